@@ -1,7 +1,7 @@
 Public Class Form1Tests
     Private Shared ReadOnly Gray As Color = Color.FromArgb(64, 64, 64)
 
-    ' J1: the program's own entry point opens Form1 as its main form, with gray buttons and the images.
+    ' The program's own entry point opens Form1 as its main form, with gray buttons and the images.
     <Fact>
     Public Sub StartOpensForm1WithGrayButtonsAndAllImages()
         Dim opened As Form = Nothing
@@ -30,13 +30,12 @@ Public Class Form1Tests
         Assert.All(colors, Sub(c) Assert.Equal(Gray, c))
     End Sub
 
-    ' J2: each row is a button and the numbers of the PictureBoxes it shows; "+" adds 100 and 101.
+    ' Each row is a button and the numbers of the PictureBoxes it shows; "+" adds 100 and 101.
     <Fact>
     Public Sub ButtonSeatButtonsShowTheirCharts()
         CheckEachButton("Button1=1", "Button3=2", "Button4=3", "Button7=1+", "Button6=2+", "Button5=4+")
     End Sub
 
-    ' J3
     <Fact>
     Public Sub SmallBlindSeatButtonsShowTheirCharts()
         CheckEachButton("Button25=5", "Button23=6", "Button28=7", "Button27=8", "Button24=9",
@@ -44,7 +43,6 @@ Public Class Form1Tests
                         "Button34=13+", "Button31=14+", "Button29=14+", "Button32=15+", "Button33=16+")
     End Sub
 
-    ' J4
     <Fact>
     Public Sub BigBlindSeatButtonsShowTheirCharts()
         CheckEachButton("Button13=17", "Button11=18", "Button12=19", "Button10=20", "Button9=14+",
@@ -52,7 +50,7 @@ Public Class Form1Tests
                         "Button17=15+", "Button18=16+")
     End Sub
 
-    ' J5: a second click hides; another button's click switches and leaves the first one Green.
+    ' A second click hides; another button's click switches and leaves the first one Green.
     <Fact>
     Public Sub SecondClickHidesAndAnotherButtonSwitches()
         Using form = ShownForm1()
